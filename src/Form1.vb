@@ -19,8 +19,8 @@ Partial Public Class Form1
         Dim intC As Integer = 0
 
         lblA.Text = intA
-        lblB.Text = intA
-        lblC.Text = intA
+        lblB.Text = intB
+        lblC.Text = intC
 
         intA = 3
         intB = intA + 3
